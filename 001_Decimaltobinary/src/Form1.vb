@@ -194,6 +194,7 @@ Public Class Form1
         Dim m As Integer
         Dim inputary(0 To 7) As Integer
         Dim counter As Integer
+        If TxtBinary.Text.Length = 8 Then str = TxtBinary.Text
         If ((TxtBinary.Text.Length >= 8) And (str <> "")) Then
             For m = 0 To str.Length - 1 Step +4
                 If m = (str.Length - 1) Then
@@ -215,6 +216,7 @@ Public Class Form1
                 hextext += Hex(counter)
                 counter = 0
             Next
+            TxtHexidecimal.Text = hextext
         End If
     End Sub
 End Class
