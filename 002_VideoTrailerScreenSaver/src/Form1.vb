@@ -18,7 +18,7 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Throws if the picture is missing from the program folder.
-        Dim GunImage As Image = Image.FromFile(Application.StartupPath() + "\hansologun.png")
+        Dim GunImage As Image = Image.FromFile(IO.Path.Combine(Application.StartupPath(), "hansologun.png"))
         PicLaserGun.Image = GunImage
         GunTimer.Interval = 3000
         GunTimer.Start()
