@@ -22,16 +22,18 @@ Public Class DecimalToBinaryTests
     End Sub
 
     <Fact>
-    Public Sub DecimalButtonWritesEightBitBinaryAndSkipsAnEmptyBox()
+    Public Sub DecimalButtonWritesEightBitBinaryAndSkipsWhatItCannotConvert()
         Box("TxtDecimal").Text = "200"
         Box("TxtBinary").Text = "1010"
         Click("btnconvertbinary")
         Assert.Equal("11001000", Box("TxtBinary").Text)
 
-        Box("TxtDecimal").Text = ""
-        Box("TxtBinary").Text = "1010"
-        Click("btnconvertbinary")
-        Assert.Equal("1010", Box("TxtBinary").Text)
+        For Each text As String In {"", "abc", "300"}
+            Box("TxtDecimal").Text = text
+            Box("TxtBinary").Text = "1010"
+            Click("btnconvertbinary")
+            Assert.Equal("1010", Box("TxtBinary").Text)
+        Next
     End Sub
 
     <Fact>
@@ -39,6 +41,8 @@ Public Class DecimalToBinaryTests
         Box("TxtDecimal").Text = "37"
         Assert.Equal("00100101", Box("TxtBinary").Text)
         Assert.Equal("25", Box("TxtHexidecimal").Text)
+        Box("TxtDecimal").Text = "3000000000"
+        Assert.Equal("00100101", Box("TxtBinary").Text)
     End Sub
 
     <Fact>
@@ -47,6 +51,13 @@ Public Class DecimalToBinaryTests
         Box("TxtDecimal").Text = "256"
         Click("btnbinarydecimal")
         Assert.Equal("163", Box("TxtDecimal").Text)
+
+        Box("TxtBinary").Text = "101"
+        Click("btnbinarydecimal")
+        Assert.Equal("5", Box("TxtDecimal").Text)
+        Box("TxtBinary").Text = "1010001a"
+        Click("btnbinarydecimal")
+        Assert.Equal("5", Box("TxtDecimal").Text)
     End Sub
 
     <Fact>
@@ -56,6 +67,12 @@ Public Class DecimalToBinaryTests
         Box("TxtBinary").Text = "11111111"
         Assert.Equal("255", Box("TxtDecimal").Text)
         Assert.Equal("FF", Box("TxtHexidecimal").Text)
+
+        For Each text As String In {"1111111a", "111111110"}
+            Box("TxtBinary").Text = text
+            Assert.Equal(text, Box("TxtBinary").Text)
+            Assert.Equal("255", Box("TxtDecimal").Text)
+        Next
     End Sub
 
     <Fact>
@@ -63,5 +80,13 @@ Public Class DecimalToBinaryTests
         Box("TxtHexidecimal").Text = "A3"
         Assert.Equal("10100011", Box("TxtBinary").Text)
         Assert.Equal("163", Box("TxtDecimal").Text)
+
+        Box("TxtHexidecimal").Text = "a3"
+        Assert.Equal("10100011", Box("TxtBinary").Text)
+        Box("TxtHexidecimal").Text = "3G"
+        Assert.Equal("", Box("TxtBinary").Text)
+        Box("TxtHexidecimal").Text = "A3F"
+        Assert.Equal("101000111111", Box("TxtBinary").Text)
+        Assert.Equal("A3F", Box("TxtHexidecimal").Text)
     End Sub
 End Class

@@ -6,6 +6,8 @@ Public Class Form1
         Dim power() As Integer = New Integer() {128, 64, 32, 16, 8, 4, 2, 1}
         Dim binary As String = ""
         If TxtDecimal.Text = "" Then Exit Sub
+        If Not IsNumeric(TxtDecimal.Text) Then Exit Sub
+        If CDbl(TxtDecimal.Text) > 255 Then Exit Sub
         dec = TxtDecimal.Text
         ' The weights are subtracted greedily from largest to smallest, producing one bit per
         ' weight, most significant bit first.
@@ -28,7 +30,7 @@ Public Class Form1
         If TxtDecimal.Text = "" Then Exit Sub
         If Not IsNumeric(TxtDecimal.Text) Then Exit Sub
         ' Values above 255 would need more than the eight weights below, so they are ignored.
-        If CInt(TxtDecimal.Text) > 255 Then Exit Sub
+        If CDbl(TxtDecimal.Text) > 255 Then Exit Sub
         dec = TxtDecimal.Text
         ' The weights are subtracted greedily from largest to smallest, and each step emits one
         ' bit. For example, 200 gives 128 + 64 + 8, which is "11001000".
@@ -50,12 +52,13 @@ Public Class Form1
         Dim power() As Integer = New Integer() {128, 64, 32, 16, 8, 4, 2, 1}
         Dim binary As String = ""
         If TxtBinary.Text = "" Then Exit Sub
+        If TxtBinary.Text Like "*[!01]*" Then Exit Sub
         sum = 0
         For i = 0 To 7
             ' Input longer than eight characters is ignored.
             If ((TxtBinary.Text.Length > 8) Or (TxtBinary.Text.Length <= 0)) Then Exit Sub
-            ' Character i carries weight power(i), so the leftmost character is worth 128.
-            ary(i) = CInt(TxtBinary.Text.Substring(i, 1))
+            ' Shorter input is read with leading zeros, so character i carries weight power(i).
+            ary(i) = CInt(TxtBinary.Text.PadLeft(8, "0"c).Substring(i, 1))
             If ary(i) = 1 Then
                 ary(i) = power(i)
             Else
@@ -80,10 +83,11 @@ Public Class Form1
         Dim counter As Integer
         sum = 0
         counter = 0
+        If TxtBinary.Text Like "*[!01]*" Then Exit Sub
         For i = 0 To 7
-            ' Only an input of exactly eight characters is converted. Lengths 0 to 7 leave the
-            ' other boxes unchanged, so partial typing does nothing.
-            If ((TxtBinary.Text.Length >= 0) And (TxtBinary.Text.Length <= 7)) Then Exit Sub
+            ' Only an input of exactly eight characters of 0 and 1 is converted. Other input
+            ' leaves the other boxes unchanged, so partial or longer typing does nothing.
+            If ((TxtBinary.Text.Length >= 0) And (TxtBinary.Text.Length <= 7)) Or (TxtBinary.Text.Length > 8) Then Exit Sub
             If TxtBinary.Text.Length = 8 Then str = TxtBinary.Text
             ' The leftmost character carries weight 128. For example, "10100011" gives 128 + 32 +
             ' 2 + 1 = 163.
@@ -134,14 +138,14 @@ Public Class Form1
         Dim wordbinary As String
         Dim i, k As Integer
         If TxtHexidecimal.Text <> "" Then
-            ' Only lengths 2 to 6 are converted. Any other length clears TxtBinary, because binary
-            ' stays empty.
+            ' Only lengths 2 to 6 are converted. Any other length, or a character that is not a hex
+            ' digit, clears TxtBinary, because binary stays empty.
             If ((TxtHexidecimal.Text.Length >= 2) And (TxtHexidecimal.Text.Length <= 6)) Then
                 For i = 0 To TxtHexidecimal.Text.Length - 1
                     Dim wordcheck As String
-                    wordcheck = TxtHexidecimal.Text.Substring(i, 1)
-                    ' Only uppercase letters are matched. Each hex digit expands to four bits, so
-                    ' two digits give the eight characters the binary handler needs.
+                    wordcheck = TxtHexidecimal.Text.Substring(i, 1).ToUpper
+                    ' Each hex digit expands to four bits, so two digits give the eight characters
+                    ' the binary handler needs.
                     If wordcheck = "F" Then
                         wordbinary = "1111"
                     ElseIf wordcheck = "E" Then
@@ -174,6 +178,9 @@ Public Class Form1
                         wordbinary = "0001"
                     ElseIf wordcheck = "0" Then
                         wordbinary = "0000"
+                    Else
+                        binary = ""
+                        Exit For
                     End If
                     binary += wordbinary
                 Next
@@ -194,6 +201,7 @@ Public Class Form1
         Dim m As Integer
         Dim inputary(0 To 7) As Integer
         Dim counter As Integer
+        If TxtBinary.Text Like "*[!01]*" Then Exit Sub
         If TxtBinary.Text.Length = 8 Then str = TxtBinary.Text
         If ((TxtBinary.Text.Length >= 8) And (str <> "")) Then
             For m = 0 To str.Length - 1 Step +4
