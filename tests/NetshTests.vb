@@ -47,6 +47,7 @@ Public Class NetshTests
             "add address ""Local Area Connection"" addr=10.97.16.1 mask=255.255.255.0 gateway=10.97.16.254 gwmetric=5",
             "add address ""Local Area Connection"" addr=10.97.16.2 mask=255.255.255.0 gateway=10.97.16.254 gwmetric=5"}
         Assert.Equal(String.Join(Environment.NewLine, lines) & Environment.NewLine, typed.ToString())
+        Assert.Empty(Addresses("10.97.16.", "255.255.255.0", ""))
     End Sub
 
     <Fact>
@@ -55,5 +56,6 @@ Public Class NetshTests
                      Addresses("10.", "255.0.0.0", "1"))
         Assert.Equal({"10.97.0.1", "10.97.1.1"}, Addresses("10.97.", "255.255.0.0", "1"))
         Assert.Empty(Addresses("10.97.", "255.25.0.0", "1"))
+        Assert.Empty(Addresses("10.", "", "1"))
     End Sub
 End Class
