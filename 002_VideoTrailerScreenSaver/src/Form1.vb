@@ -6,9 +6,11 @@ Public Class Form1
         down.X = PicLaserGun.Location.X - 5
         down.Y = PicLaserGun.Location.Y + 5
         PicLaserGun.Location = down
+        Me.Refresh()
+        System.Threading.Thread.Sleep(200)
 
-        ' Reverses the shift above, so each tick ends where it started: (38,140) to (33,145) and
-        ' back.
+        ' Reverses the shift above, after it has shown for 200 ms, so each tick ends where it
+        ' started: (38,140) to (33,145) and back.
         Up.X = PicLaserGun.Location.X + 5
         Up.Y = PicLaserGun.Location.Y - 5
         PicLaserGun.Location = Up
