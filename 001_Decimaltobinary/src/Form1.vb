@@ -1,7 +1,7 @@
 Public Class Form1
 
     Private Sub btnconvertbinary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnconvertbinary.Click
-        Dim value, i, dec As Integer
+        Dim i, dec As Integer
 
         Dim power() As Integer = New Integer() {128, 64, 32, 16, 8, 4, 2, 1}
         Dim binary As String = ""
@@ -14,17 +14,16 @@ Public Class Form1
         For i = 0 To 7
             If dec >= power(i) Then
                 binary = binary & 1
-                value = dec - power(i)
-                dec = value
+                dec -= power(i)
             Else
                 binary = binary & 0
             End If
         Next
-        TxtBinary.Text = binary.ToString
+        TxtBinary.Text = binary
     End Sub
 
     Private Sub TxtDecimal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtDecimal.TextChanged
-        Dim value, i, dec As Integer
+        Dim i, dec As Integer
         Dim power() As Integer = New Integer() {128, 64, 32, 16, 8, 4, 2, 1}
         Dim binary As String = ""
         If TxtDecimal.Text = "" Then Exit Sub
@@ -37,20 +36,18 @@ Public Class Form1
         For i = 0 To 7
             If dec >= power(i) Then
                 binary = binary & 1
-                value = dec - power(i)
-                dec = value
+                dec -= power(i)
             Else
                 binary = binary & 0
             End If
         Next
-        TxtBinary.Text = binary.ToString
+        TxtBinary.Text = binary
     End Sub
 
     Private Sub btnbinarydecimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbinarydecimal.Click
-        Dim ary(0 To 7) As Integer, ary1(0 To 7) As String
-        Dim sum, i, num As Integer
+        Dim ary(0 To 7) As Integer
+        Dim sum, i As Integer
         Dim power() As Integer = New Integer() {128, 64, 32, 16, 8, 4, 2, 1}
-        Dim binary As String = ""
         If TxtBinary.Text = "" Then Exit Sub
         If TxtBinary.Text Like "*[!01]*" Then Exit Sub
         sum = 0
@@ -70,11 +67,10 @@ Public Class Form1
     End Sub
 
     Private Sub TxtBinary_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtBinary.TextChanged
-        Dim value, i, c, dec, l, j As Integer
+        Dim i, l, j As Integer
         Dim sum As Integer
         Dim power() As Integer = New Integer() {128, 64, 32, 16, 8, 4, 2, 1}
         Dim power1() As Integer = New Integer() {8, 4, 2, 1}
-        Dim allowedhex() As String = New String() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "A", "B", "C", "D", "E", "F"}
         Dim hextext As String = ""
         Dim str As String = ""
         Dim convertlist As New List(Of String)
@@ -102,7 +98,7 @@ Public Class Form1
             ' The eight-character string is split into two 4-bit groups at offsets 0 and 4. Each
             ' group becomes one hex digit, so "10100011" splits into "1010" and "0011" and gives
             ' "A3".
-            For m = 0 To str.Length - 1 Step +4
+            For m = 0 To str.Length - 1 Step 4
                 If m = (str.Length - 1) Then
                     convertlist.Add(str.Substring(m, 1))
                 Else
@@ -136,7 +132,7 @@ Public Class Form1
     Private Sub TxtHexidecimal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtHexidecimal.TextChanged
         Dim binary As String = ""
         Dim wordbinary As String
-        Dim i, k As Integer
+        Dim i As Integer
         If TxtHexidecimal.Text <> "" Then
             ' Only lengths 2 to 6 are converted. Any other length, or a character that is not a hex
             ' digit, clears TxtBinary, because binary stays empty.
@@ -186,15 +182,12 @@ Public Class Form1
                 Next
             End If
         End If
-        TxtBinary.Text = binary.ToString
+        TxtBinary.Text = binary
     End Sub
 
     Private Sub BtnBinaryToHex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBinaryToHex.Click
-        Dim value, i, c, dec, l, j As Integer
-        Dim sum As Integer
-        Dim power() As Integer = New Integer() {128, 64, 32, 16, 8, 4, 2, 1}
+        Dim l, j As Integer
         Dim power1() As Integer = New Integer() {8, 4, 2, 1}
-        Dim allowedhex() As String = New String() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "A", "B", "C", "D", "E", "F"}
         Dim str As String = ""
         Dim hextext As String = ""
         Dim convertlist As New List(Of String)
@@ -204,7 +197,7 @@ Public Class Form1
         If TxtBinary.Text Like "*[!01]*" Then Exit Sub
         If TxtBinary.Text.Length = 8 Then str = TxtBinary.Text
         If ((TxtBinary.Text.Length >= 8) And (str <> "")) Then
-            For m = 0 To str.Length - 1 Step +4
+            For m = 0 To str.Length - 1 Step 4
                 If m = (str.Length - 1) Then
                     convertlist.Add(str.Substring(m, 1))
                 Else
